@@ -212,7 +212,7 @@ Partial Class Form1
         '
         'OFD1
         '
-        Me.OFD1.Filter = """Excel Files|*.xls|All Files|*.*"""
+        Me.OFD1.Filter = "Excel Files|*.xls|All Files|*.*"
         '
         'txtRly2
         '
