@@ -10,11 +10,21 @@ Public NotInheritable Class RunningProgram
     Private ReadOnly main As Form
 
     Public Sub New()
-        ui = New Thread(Sub() MCNTM_Calculations.My.MyApplication.Main(New String() {}))
+        Dim failure As Exception = Nothing
+        ui = New Thread(Sub()
+                            Try
+                                MCNTM_Calculations.My.MyApplication.Main(New String() {})
+                            Catch ex As Exception
+                                failure = ex
+                            End Try
+                        End Sub)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        main = Shown(Of MCNTM_Calculations.Form1)()
+        main = WaitFor(Function()
+                           If failure IsNot Nothing Then Throw New InvalidOperationException("The program did not start", failure)
+                           Return Application.OpenForms.OfType(Of MCNTM_Calculations.Form1)().FirstOrDefault(Function(f) f.Visible)
+                       End Function, "Form1")
     End Sub
 
     ''' <summary>Runs f on the program's thread, where its screens live.</summary>
@@ -56,7 +66,13 @@ Public NotInheritable Class RunningProgram
         Dim captions As New List(Of String)
         Dim done = button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
         For Each answer In answers
-            Dim dialog = WaitFor(AddressOf OpenDialog, "a dialog to answer " & answer)
+            Dim dialog = WaitFor(Function()
+                                     If done.IsCompleted Then
+                                         button.EndInvoke(done)
+                                         Throw New InvalidOperationException(button.Name & " ended with no dialog to answer " & answer)
+                                     End If
+                                     Return OpenDialog()
+                                 End Function, "a dialog to answer " & answer)
             Dim parts = answer.Split("|"c)
             captions.Add(Read(Function() dialog.Text))
             Dim all = Read(Function() Controls(dialog).ToList())
@@ -66,6 +82,7 @@ Public NotInheritable Class RunningProgram
             WaitFor(Function() Not Read(Function() dialog.Visible), "the dialog to close")
         Next
         WaitFor(Function() done.IsCompleted, button.Name & "'s work to end")
+        button.EndInvoke(done)
         Assert.Null(OpenDialog())
         Return captions
     End Function
