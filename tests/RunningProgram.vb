@@ -101,13 +101,13 @@ Public NotInheritable Class RunningProgram
 
     ''' <summary>Get Data, Compute, Print answered No, then Next, as each data screen has them.</summary>
     Public Sub Complete(screen As Form)
-        If screen Is Shown(Of MCNTM_Calculations.Form2)() Then Act(Sub() DirectCast(screen, MCNTM_Calculations.Form2).optBG.Checked = True)
+        If TypeOf screen Is MCNTM_Calculations.Form2 Then Act(Sub() DirectCast(screen, MCNTM_Calculations.Form2).optBG.Checked = True)
         For Each name In {"btnCopy", "btnCompute", "btnPrint", "btnNext"}
             Click(CType(screen.Controls(name), Button), If(name = "btnPrint", {"No"}, {}))
         Next
     End Sub
 
-    ''' <summary>The cells of a grid's row as the screen shows them, and the grid's row count.</summary>
+    ''' <summary>The cells of a grid's row as the screen shows them.</summary>
     Public Function Row(grid As DataGridView, index As Integer) As String()
         Return Read(Function() grid.Rows(index).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.FormattedValue)).ToArray())
     End Function
@@ -117,12 +117,11 @@ Public NotInheritable Class RunningProgram
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Read(Function()
-                 For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-                     f.Close()
-                 Next
-                 Return True
-             End Function)
+        Act(Sub()
+                For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+                    f.Close()
+                Next
+            End Sub)
         ui.Join(10000)
     End Sub
 

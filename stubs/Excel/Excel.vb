@@ -60,7 +60,7 @@ Namespace Microsoft.Office.Interop.Excel
         End Property
 
         ''' <summary>The stand-in only reads, so there is nothing to save.</summary>
-        Public Sub Close(Optional SaveChanges As Boolean = False, Optional Filename As String = Nothing)
+        Public Sub Close(SaveChanges As Boolean, Filename As String)
         End Sub
     End Class
 
