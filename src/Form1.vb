@@ -21,9 +21,10 @@ Public Class Form1
     End Sub
 
     Private Sub btnFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFile.Click
-        ' Any error from the dialog or file name jumps to EH1 and exits, leaving Proceed disabled.
+        ' Cancelling the dialog, or any error from it or the file name, jumps to EH1 and exits,
+        ' leaving Proceed and the chosen file as they were.
         On Error GoTo EH1
-        OFD1.ShowDialog()
+        If OFD1.ShowDialog() <> DialogResult.OK Then GoTo EH1
         txtT11.Text = OFD1.FileName()
         strF1 = OFD1.FileName()
 

@@ -1,7 +1,7 @@
 Public Class Form2
     Inherits System.Windows.Forms.Form
     
-    Dim APP As Excel.Application = New Excel.ApplicationClass
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim strFI As String
@@ -63,60 +63,68 @@ Public Class Form2
     End Sub
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
-        worksheet = DirectCast(workbook.Sheets(1), Excel.Worksheet)
+        ' Excel starts for this read and is quit when it ends, even if the read fails, so Get Data
+        ' can run again after another gauge is chosen.
+        APP = New Excel.ApplicationClass
+        Try
+            workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
+            worksheet = DirectCast(workbook.Sheets(1), Excel.Worksheet)
 
-        ' Cell B1 holds the segment count, and segment rows start at sheet row 3. The arrays hold
-        ' indices 0 to 20, so at most 21 segments fit.
-        txtNSeg.Text = worksheet.Cells(1, 2).value
-        ' Val gives 0 for blank or non-numeric text, and then no rows are read.
-        intK1 = Val(txtNSeg.Text)
+            ' Cell B1 holds the segment count, and segment rows start at sheet row 3. The arrays are
+            ' sized to that count.
+            txtNSeg.Text = worksheet.Cells(1, 2).value
+            ' Val gives 0 for blank or non-numeric text, and then no rows are read.
+            intK1 = Val(txtNSeg.Text)
+            ReDim strSn(intK1), strMaint(intK1), strLn(intK1), sngTkm(intK1), sngEqtkm(intK1), sngLWR(intK1), sngConc1(intK1)
+            ReDim sngConc2(intK1), sngTout(intK1), sngGMT(intK1), sngKmf(intK1), sngKmt(intK1), sngKm1(intK1)
 
-        For intI = 0 To intK1 - 1
+            For intI = 0 To intK1 - 1
 
-            TB1.Text = worksheet.Cells(intI + 3, 1).value
-            strSn(intI) = TB1.Text
+                TB1.Text = worksheet.Cells(intI + 3, 1).value
+                strSn(intI) = TB1.Text
 
-            TB2.Text = worksheet.Cells(intI + 3, 2).value
-            strLn(intI) = TB2.Text
+                TB2.Text = worksheet.Cells(intI + 3, 2).value
+                strLn(intI) = TB2.Text
 
-            TB3.Text = worksheet.Cells(intI + 3, 3).value
-            sngKmf(intI) = Val(TB3.Text)
+                TB3.Text = worksheet.Cells(intI + 3, 3).value
+                sngKmf(intI) = Val(TB3.Text)
 
-            TB4.Text = worksheet.Cells(intI + 3, 4).value
-            sngKmt(intI) = Val(TB4.Text)
+                TB4.Text = worksheet.Cells(intI + 3, 4).value
+                sngKmt(intI) = Val(TB4.Text)
 
-            TB5.Text = worksheet.Cells(intI + 3, 5).value
-            sngKm1(intI) = Val(TB5.Text)
+                TB5.Text = worksheet.Cells(intI + 3, 5).value
+                sngKm1(intI) = Val(TB5.Text)
 
-            TB6.Text = worksheet.Cells(intI + 3, 6).value
-            sngConc1(intI) = Val(TB6.Text)
+                TB6.Text = worksheet.Cells(intI + 3, 6).value
+                sngConc1(intI) = Val(TB6.Text)
 
-            TB7.Text = worksheet.Cells(intI + 3, 7).value
-            sngConc2(intI) = Val(TB7.Text)
+                TB7.Text = worksheet.Cells(intI + 3, 7).value
+                sngConc2(intI) = Val(TB7.Text)
 
-            TB8.Text = worksheet.Cells(intI + 3, 8).value
-            sngTout(intI) = Val(TB8.Text)
+                TB8.Text = worksheet.Cells(intI + 3, 8).value
+                sngTout(intI) = Val(TB8.Text)
 
-            TB9.Text = worksheet.Cells(intI + 3, 9).value
-            sngGMT(intI) = Val(TB9.Text)
+                TB9.Text = worksheet.Cells(intI + 3, 9).value
+                sngGMT(intI) = Val(TB9.Text)
 
-            TB10.Text = worksheet.Cells(intI + 3, 10).value
-            sngLWR(intI) = Val(TB10.Text)
+                TB10.Text = worksheet.Cells(intI + 3, 10).value
+                sngLWR(intI) = Val(TB10.Text)
 
-            TB11.Text = worksheet.Cells(intI + 3, 11).value
-            strMaint(intI) = TB11.Text
+                TB11.Text = worksheet.Cells(intI + 3, 11).value
+                strMaint(intI) = TB11.Text
 
-            TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
-            TB5.Text = "" : TB6.Text = "" : TB7.Text = "" : TB8.Text = ""
-            TB9.Text = "" : TB10.Text = "" : TB11.Text = ""
+                TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
+                TB5.Text = "" : TB6.Text = "" : TB7.Text = "" : TB8.Text = ""
+                TB9.Text = "" : TB10.Text = "" : TB11.Text = ""
 
-        Next
+            Next
 
-        ' The workbook closes without saving, and Excel is quit once the data is held in the
-        ' arrays.
-        APP.ActiveWorkbook.Close(False, strFI)
-        APP.Quit()
+            ' The workbook closes without saving, and Excel is quit once the data is held in the
+            ' arrays.
+            APP.ActiveWorkbook.Close(False, strFI)
+        Finally
+            APP.Quit()
+        End Try
 
         Grid1.RowCount = 1
 
@@ -140,6 +148,7 @@ Public Class Form2
         intN3 = Val(txtT14.Text)
 
         intQ = 0
+        sngHLWR = 0
 
         For intI = 0 To intK1 - 1
 
@@ -152,8 +161,7 @@ Public Class Form2
                 Exit Sub
             End If
 
-            ' These are running totals over every segment. sngHLWR starts at zero only in
-            ' Form2_Load.
+            ' These are running totals over every segment. sngHLWR starts at zero on each Compute.
             sngHLWR = sngHLWR + sngLWR(intI)
             ' Segment length is (Km to − Km from) + extra km; for example, 12.5 to 20.0 with 0.5
             ' extra gives 8.0.
@@ -185,14 +193,13 @@ Public Class Form2
 
         If intJ = vbYes Then
             CaptureScreen()
-            ' Printing runs even if the dialog is cancelled; OK only changes the printer settings.
+            ' Only OK prints, on the printer settings chosen in the dialog.
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings
 
             If PDG1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+                PrintDocument1.Print()
             End If
-
-            PrintDocument1.Print()
         End If
 
         btnPrint.Enabled = False
@@ -202,11 +209,14 @@ Public Class Form2
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         ' The copy is taken from the screen at the form's position, so any window covering the
         ' form is printed too.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.DrawImage(Memoryimage, 0, 0)

@@ -9,13 +9,12 @@ Imports System.Drawing.Printing
 ''' out mandays for M1 to M4. The buttons run in order: Get Data, Compute, Print, Next.
 ''' </summary>
 Public Class Form6
-    Dim APP As New Excel.Application
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim intNB As Integer
     ''' <summary>
-    ''' Each array holds indices 0 to 12, so a sheet may list at most 13 beat lengths or vulnerable
-    ''' locations.
+    ''' Get Data sizes the arrays to the sheet's counts of beat lengths and vulnerable locations.
     ''' </summary>
     Dim intTB(12) As Integer                    'tb-No days needing patrolling in button & no of equal BLs below this BL(B.L No.)
     Dim intND(12) As Integer                    'nd-No of Duty shifts
@@ -55,61 +54,68 @@ Public Class Form6
     End Sub
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
-        worksheet = workbook.Sheets(4)
+        ' Excel runs for this read only, and is quit even if the read fails.
+        APP = New Excel.Application
+        Try
+            workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
+            worksheet = workbook.Sheets(4)
 
-        ' On sheet 4, column B holds the counts (row 3 for beat lengths, row 9 for locations), and
-        ' each item's data runs across from column C.
-        txtM11.Text = worksheet.Cells(3, 2).value     'M1a No. of Beat Lengths
-        intNB = Val(txtM11.Text)
+            ' On sheet 4, column B holds the counts (row 3 for beat lengths, row 9 for locations), and
+            ' each item's data runs across from column C.
+            txtM11.Text = worksheet.Cells(3, 2).value     'M1a No. of Beat Lengths
+            intNB = Val(txtM11.Text)
+            ReDim intND(intNB), intNBL(intNB), intNS(intNB), intNM(intNB)
 
-        For intI = 0 To (intNB - 1)
-            ' The hidden TB boxes stage each cell value. Val turns blank or non-numeric cells into
-            ' 0.
-            TB1.Text = worksheet.Cells(4, intI + 3).Value       'No. of days Patrolling required in the beat length: number of days
-            intND(intI) = Val(TB1.Text)
-            TB2.Text = worksheet.Cells(5, intI + 3).Value       'Length of beat in Km: number of beats
-            intNBL(intI) = Val(TB2.Text)
-            TB3.Text = worksheet.Cells(6, intI + 3).Value       'No. of shifts
-            intNS(intI) = Val(TB3.Text)
-            TB4.Text = worksheet.Cells(7, intI + 3).Value       'No. of men in each shift
-            intNM(intI) = Val(TB4.Text)
-            TB1.Text = ""
-            TB2.Text = ""
-            TB3.Text = ""
-            TB4.Text = ""
-        Next intI
+            For intI = 0 To (intNB - 1)
+                ' The hidden TB boxes stage each cell value. Val turns blank or non-numeric cells into
+                ' 0.
+                TB1.Text = worksheet.Cells(4, intI + 3).Value       'No. of days Patrolling required in the beat length: number of days
+                intND(intI) = Val(TB1.Text)
+                TB2.Text = worksheet.Cells(5, intI + 3).Value       'Length of beat in Km: number of beats
+                intNBL(intI) = Val(TB2.Text)
+                TB3.Text = worksheet.Cells(6, intI + 3).Value       'No. of shifts
+                intNS(intI) = Val(TB3.Text)
+                TB4.Text = worksheet.Cells(7, intI + 3).Value       'No. of men in each shift
+                intNM(intI) = Val(TB4.Text)
+                TB1.Text = ""
+                TB2.Text = ""
+                TB3.Text = ""
+                TB4.Text = ""
+            Next intI
 
-        Grid1.RowCount = 1
+            Grid1.RowCount = 1
 
-        For intI = 0 To (intNB - 1)
-            Grid1.Rows.Add(intI + 1, intND(intI), intNBL(intI), intNS(intI), intNM(intI))
-            ' The grid has no scroll bars, so its height must fit every row. For example, 3 rows
-            ' give 47 + 66 = 113 pixels.
-            Grid1.Height = 47 + (intNB * 22)
-        Next intI
+            For intI = 0 To (intNB - 1)
+                Grid1.Rows.Add(intI + 1, intND(intI), intNBL(intI), intNS(intI), intNM(intI))
+                ' The grid has no scroll bars, so its height must fit every row. For example, 3 rows
+                ' give 47 + 66 = 113 pixels.
+                Grid1.Height = 47 + (intNB * 22)
+            Next intI
 
-        txtM41.Text = worksheet.Cells(9, 2).value         'M4a No of Vulnerable locations
-        intVL = Val(txtM41.Text)
-        For intI = 0 To (intVL - 1)
-            TB1.Text = worksheet.Cells(10, intI + 3).Value       'No of days required to watch at the location : number of days
-            intDV(intI) = Val(TB1.Text)
-            TB2.Text = worksheet.Cells(11, intI + 3).Value       'No of duty shifts : number of shifts
-            intDS(intI) = Val(TB2.Text)
-            TB1.Text = ""
-            TB2.Text = ""
-        Next intI
+            txtM41.Text = worksheet.Cells(9, 2).value         'M4a No of Vulnerable locations
+            intVL = Val(txtM41.Text)
+            ReDim intDV(intVL), intDS(intVL)
+            For intI = 0 To (intVL - 1)
+                TB1.Text = worksheet.Cells(10, intI + 3).Value       'No of days required to watch at the location : number of days
+                intDV(intI) = Val(TB1.Text)
+                TB2.Text = worksheet.Cells(11, intI + 3).Value       'No of duty shifts : number of shifts
+                intDS(intI) = Val(TB2.Text)
+                TB1.Text = ""
+                TB2.Text = ""
+            Next intI
 
-        Grid2.RowCount = 1
+            Grid2.RowCount = 1
 
-        For intI = 0 To (intVL - 1)
-            Grid2.Rows.Add(intI + 1, intDV(intI), intDS(intI))
-            Grid2.Height = 47 + (intVL * 22)
-        Next intI
+            For intI = 0 To (intVL - 1)
+                Grid2.Rows.Add(intI + 1, intDV(intI), intDS(intI))
+                Grid2.Height = 47 + (intVL * 22)
+            Next intI
 
-        ' Closes without saving and quits Excel, so Get Data is disabled and cannot run again.
-        APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
-        APP.Quit()
+            ' Closes without saving; Excel is quit below.
+            APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
+        Finally
+            APP.Quit()
+        End Try
 
         btnCopy.Enabled = False
         btnCompute.Enabled = True
@@ -157,11 +163,11 @@ Public Class Form6
             ' the image.
             CaptureScreen()
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings
+            ' Cancelling the dialog prints nothing.
             If PDG1.ShowDialog() = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+                PrintDocument1.Print()
             End If
-            ' Cancelling the dialog keeps the earlier settings, and the page still prints.
-            PrintDocument1.Print()
         End If
         btnPrint.Enabled = False
         btnNext.Enabled = True
@@ -175,6 +181,8 @@ Public Class Form6
         ' Copies the screen area at the form's position, so anything covering the form is captured
         ' too.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 
 Public Class Form7
 
-    Private APP As Excel.Application = New Excel.ApplicationClass
+    Private APP As Excel.Application
     Private worksheet As Excel.Worksheet
     Private workbook As Excel.Workbook
     Private intI, intN4, intN5 As Integer
@@ -15,55 +15,60 @@ Public Class Form7
 
     
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
-        worksheet = workbook.Sheets(5)
+        ' Excel runs for this read only, and is quit even if the read fails.
+        APP = New Excel.ApplicationClass
+        Try
+            workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
+            worksheet = workbook.Sheets(5)
 
 
-        '*Get the inputs
+            '*Get the inputs
 
-        'M5
+            'M5
 
-        txtNLC.Text = worksheet.Cells(3, 2).value
-        ' Val gives 0 for an empty or non-numeric cell.
-        intNLC = Val(txtNLC.Text)
+            txtNLC.Text = worksheet.Cells(3, 2).value
+            ' Val gives 0 for an empty or non-numeric cell.
+            intNLC = Val(txtNLC.Text)
 
-        'M6
+            'M6
 
-        txtKBeats.Text = worksheet.Cells(6, 2).value
-        intKbeats = Val(txtKBeats.Text)
+            txtKBeats.Text = worksheet.Cells(6, 2).value
+            intKbeats = Val(txtKBeats.Text)
 
-        'M7
+            'M7
 
-        txtNG.Text = worksheet.Cells(8, 2).value
-        intNG = Val(txtNG.Text)
+            txtNG.Text = worksheet.Cells(8, 2).value
+            intNG = Val(txtNG.Text)
 
-        'M8
+            'M8
 
-        txtSL.Text = worksheet.Cells(10, 2).value
-        intSL = Val(txtSL.Text)
-        ' Store locations are capped at 2, and the box shows the capped value.
-        If intSL > 2 Then
-            intSL = 2
-            txtSL.Text = intSL
-        End If
+            txtSL.Text = worksheet.Cells(10, 2).value
+            intSL = Val(txtSL.Text)
+            ' Store locations are capped at 2, and the box shows the capped value.
+            If intSL > 2 Then
+                intSL = 2
+                txtSL.Text = intSL
+            End If
 
-        'Level Crossings
+            'Level Crossings
 
-        txtLCN.Text = worksheet.Cells(4, 3).value
-        intLCN(0) = Val(txtLCN.Text)
+            txtLCN.Text = worksheet.Cells(4, 3).value
+            intLCN(0) = Val(txtLCN.Text)
 
-        'Level Crossings
+            'Level Crossings
 
-        txtLCN1.Text = worksheet.Cells(4, 4).value
-        intLCN(1) = Val(txtLCN1.Text)
+            txtLCN1.Text = worksheet.Cells(4, 4).value
+            intLCN(1) = Val(txtLCN1.Text)
 
-        'Level Crossings
+            'Level Crossings
 
-        txtLCN2.Text = worksheet.Cells(4, 5).value
-        intLCN(2) = Val(txtLCN2.Text)
+            txtLCN2.Text = worksheet.Cells(4, 5).value
+            intLCN(2) = Val(txtLCN2.Text)
 
-        APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
-        APP.Quit()
+            APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
+        Finally
+            APP.Quit()
+        End Try
         btnCopy.Enabled = False
         btnCompute.Enabled = True
     End Sub
@@ -130,8 +135,8 @@ Public Class Form7
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings
             If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+                PrintDocument1.Print()
             End If
-            PrintDocument1.Print()
         End If
 
         btnPrint.Enabled = False
@@ -145,6 +150,8 @@ Public Class Form7
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

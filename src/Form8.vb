@@ -1,5 +1,5 @@
 Public Class Form8
-    Dim APP As New Excel.Application
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim intN1(12) As Integer
@@ -28,44 +28,49 @@ Public Class Form8
         txtRly2.Text = Date.Today
     End Sub
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
+        ' Excel runs for this read only, and is quit even if the read fails.
+        APP = New Excel.Application
+        Try
+            workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
 
-        worksheet = workbook.Sheets(6)
-        ' Row 4, columns 2 to 5, hold the one- to four-track figures. Val gives 0 for blank or
-        ' non-numeric cells.
-        txtND.Text = worksheet.Cells(4, 2).value
-        intNT(0) = Val(txtND.Text)
-        txtND1.Text = worksheet.Cells(4, 3).value
-        intNT(1) = Val(txtND1.Text)
-        txtND2.Text = worksheet.Cells(4, 4).value
-        intNT(2) = Val(txtND2.Text)
-        txtND3.Text = worksheet.Cells(4, 5).value
-        intNT(3) = Val(txtND3.Text)
+            worksheet = workbook.Sheets(6)
+            ' Row 4, columns 2 to 5, hold the one- to four-track figures. Val gives 0 for blank or
+            ' non-numeric cells.
+            txtND.Text = worksheet.Cells(4, 2).value
+            intNT(0) = Val(txtND.Text)
+            txtND1.Text = worksheet.Cells(4, 3).value
+            intNT(1) = Val(txtND1.Text)
+            txtND2.Text = worksheet.Cells(4, 4).value
+            intNT(2) = Val(txtND2.Text)
+            txtND3.Text = worksheet.Cells(4, 5).value
+            intNT(3) = Val(txtND3.Text)
 
-        txtND4.Text = worksheet.Cells(6, 2).value
-        sngLen(0) = Val(txtND4.Text)
-        txtND5.Text = worksheet.Cells(6, 3).value
-        sngLen(1) = Val(txtND5.Text)
-        txtND6.Text = worksheet.Cells(6, 4).value
-        sngLen(2) = Val(txtND6.Text)
-        txtND7.Text = worksheet.Cells(6, 5).value
-        sngLen(3) = Val(txtND7.Text)
+            txtND4.Text = worksheet.Cells(6, 2).value
+            sngLen(0) = Val(txtND4.Text)
+            txtND5.Text = worksheet.Cells(6, 3).value
+            sngLen(1) = Val(txtND5.Text)
+            txtND6.Text = worksheet.Cells(6, 4).value
+            sngLen(2) = Val(txtND6.Text)
+            txtND7.Text = worksheet.Cells(6, 5).value
+            sngLen(3) = Val(txtND7.Text)
 
-        txtND8.Text = worksheet.Cells(8, 2).value
-        sngLen(4) = Val(txtND8.Text)
-        txtND9.Text = worksheet.Cells(8, 3).value
-        sngLen(5) = Val(txtND9.Text)
-        txtND10.Text = worksheet.Cells(8, 4).value
-        sngLen(6) = Val(txtND10.Text)
-        txtND11.Text = worksheet.Cells(8, 5).value
-        sngLen(7) = Val(txtND11.Text)
+            txtND8.Text = worksheet.Cells(8, 2).value
+            sngLen(4) = Val(txtND8.Text)
+            txtND9.Text = worksheet.Cells(8, 3).value
+            sngLen(5) = Val(txtND9.Text)
+            txtND10.Text = worksheet.Cells(8, 4).value
+            sngLen(6) = Val(txtND10.Text)
+            txtND11.Text = worksheet.Cells(8, 5).value
+            sngLen(7) = Val(txtND11.Text)
 
-        txtND12.Text = worksheet.Cells(10, 2).value
-        sngLen(12) = Val(txtND12.Text)
+            txtND12.Text = worksheet.Cells(10, 2).value
+            sngLen(12) = Val(txtND12.Text)
 
-        ' Changes are discarded and Excel is quit, so APP cannot be used for a second read.
-        APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
-        APP.Quit()
+            ' Changes are discarded; Excel is quit below.
+            APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
+        Finally
+            APP.Quit()
+        End Try
 
         btnCopy.Enabled = False
         btnCompute.Enabled = True
@@ -118,8 +123,8 @@ Public Class Form8
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings
             If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+                PrintDocument1.Print()
             End If
-            PrintDocument1.Print()
         End If
         btnPrint.Enabled = False
         btnNext.Enabled = True
@@ -137,6 +142,8 @@ Public Class Form8
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As Object, ByVal _

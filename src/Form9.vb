@@ -1,5 +1,5 @@
 Public Class Form9
-    Dim APP As New Excel.Application()
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim intTB1, intTB2, intTB3, intTB4, intI As Integer
@@ -29,83 +29,88 @@ Public Class Form9
     End Sub
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
-        ' The data is read from the seventh sheet by position, not by name.
-        worksheet = workbook.Sheets(7)
-        txtTB1.Text = worksheet.Cells(3, 2).value
-        intTB1 = Val(txtTB1.Text)
-        ' sngTB11 holds indices 0 to 8, so a count above 9 throws here. Val turns blank or
-        ' non-numeric text into 0, which skips the loop.
-        For intI = 0 To intTB1 - 1
-            TB1.Text = worksheet.Cells(4, intI + 3).value
-            sngTB11(intI) = Val(TB1.Text)
-            TB1.Text = ""
-        Next intI
+        ' Excel runs for this read only, and is quit even if the read fails.
+        APP = New Excel.Application()
+        Try
+            workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
+            ' The data is read from the seventh sheet by position, not by name.
+            worksheet = workbook.Sheets(7)
+            txtTB1.Text = worksheet.Cells(3, 2).value
+            intTB1 = Val(txtTB1.Text)
+            ' sngTB11 holds indices 0 to 8, so a count above 9 throws here. Val turns blank or
+            ' non-numeric text into 0, which skips the loop.
+            For intI = 0 To intTB1 - 1
+                TB1.Text = worksheet.Cells(4, intI + 3).value
+                sngTB11(intI) = Val(TB1.Text)
+                TB1.Text = ""
+            Next intI
 
-        txtTB2.Text = worksheet.Cells(6, 2).value
-        intTB2 = Val(txtTB2.Text)
-        For intI = 0 To intTB2 - 1
-            TB1.Text = worksheet.Cells(7, intI + 3).value
-            sngTB22(intI) = Val(TB1.Text)
-            TB2.Text = worksheet.Cells(8, intI + 3).value
-            sngTB23(intI) = Val(TB2.Text)
-            TB1.Text = ""
-            TB2.Text = ""
-        Next intI
+            txtTB2.Text = worksheet.Cells(6, 2).value
+            intTB2 = Val(txtTB2.Text)
+            For intI = 0 To intTB2 - 1
+                TB1.Text = worksheet.Cells(7, intI + 3).value
+                sngTB22(intI) = Val(TB1.Text)
+                TB2.Text = worksheet.Cells(8, intI + 3).value
+                sngTB23(intI) = Val(TB2.Text)
+                TB1.Text = ""
+                TB2.Text = ""
+            Next intI
 
-        txtTB3.Text = worksheet.Cells(12, 2).value
-        intTB3 = Val(txtTB3.Text)
+            txtTB3.Text = worksheet.Cells(12, 2).value
+            intTB3 = Val(txtTB3.Text)
 
-        txtTB4.Text = worksheet.Cells(16, 2).value
-        intTB4 = Val(txtTB4.Text)
-        For intI = 0 To intTB4 - 1
-            TB1.Text = worksheet.Cells(17, intI + 3).value
-            sngTB44(intI) = Val(TB1.Text)
-            TB2.Text = worksheet.Cells(18, intI + 3).value
-            sngTB45(intI) = Val(TB2.Text)
-            TB1.Text = ""
-            TB2.Text = ""
-        Next intI
+            txtTB4.Text = worksheet.Cells(16, 2).value
+            intTB4 = Val(txtTB4.Text)
+            For intI = 0 To intTB4 - 1
+                TB1.Text = worksheet.Cells(17, intI + 3).value
+                sngTB44(intI) = Val(TB1.Text)
+                TB2.Text = worksheet.Cells(18, intI + 3).value
+                sngTB45(intI) = Val(TB2.Text)
+                TB1.Text = ""
+                TB2.Text = ""
+            Next intI
 
-        txtS71.Text = worksheet.Cells(10, 3).value
-        intS71 = Val(txtS71.Text)
-        txtS72.Text = worksheet.Cells(10, 4).value
-        intS72 = Val(txtS72.Text)
-        txtS73.Text = worksheet.Cells(10, 5).value
-        intS73 = Val(txtS73.Text)
+            txtS71.Text = worksheet.Cells(10, 3).value
+            intS71 = Val(txtS71.Text)
+            txtS72.Text = worksheet.Cells(10, 4).value
+            intS72 = Val(txtS72.Text)
+            txtS73.Text = worksheet.Cells(10, 5).value
+            intS73 = Val(txtS73.Text)
 
-        txtS91.Text = worksheet.Cells(14, 3).value
-        intS91 = Val(txtS91.Text)
-        txtS92.Text = worksheet.Cells(14, 4).value
-        intS92 = Val(txtS92.Text)
-        txtS93.Text = worksheet.Cells(14, 5).value
-        intS93 = Val(txtS93.Text)
-        txtKey.Text = worksheet.Cells(19, 2).value
-        txtLR.Text = worksheet.Cells(20, 2).value
-        txtSS.Text = worksheet.Cells(21, 2).value
-        txtSDC.Text = worksheet.Cells(22, 2).value
-        Grid1.RowCount = 1 ' create or make room to store row 1
-        For intI = 0 To intTB1 - 1
-            Grid1.Rows.Add(intI + 1, sngTB11(intI))
-            ' Each row adds 22 pixels to a 47-pixel base, for example 3 rows give 113.
-            Grid1.Height = 47 + intTB1 * 22
-        Next intI
+            txtS91.Text = worksheet.Cells(14, 3).value
+            intS91 = Val(txtS91.Text)
+            txtS92.Text = worksheet.Cells(14, 4).value
+            intS92 = Val(txtS92.Text)
+            txtS93.Text = worksheet.Cells(14, 5).value
+            intS93 = Val(txtS93.Text)
+            txtKey.Text = worksheet.Cells(19, 2).value
+            txtLR.Text = worksheet.Cells(20, 2).value
+            txtSS.Text = worksheet.Cells(21, 2).value
+            txtSDC.Text = worksheet.Cells(22, 2).value
+            Grid1.RowCount = 1 ' create or make room to store row 1
+            For intI = 0 To intTB1 - 1
+                Grid1.Rows.Add(intI + 1, sngTB11(intI))
+                ' Each row adds 22 pixels to a 47-pixel base, for example 3 rows give 113.
+                Grid1.Height = 47 + intTB1 * 22
+            Next intI
 
-        Grid2.RowCount = 1
-        For intI = 0 To intTB2 - 1
-            Grid2.Rows.Add(intI + 1, sngTB22(intI), sngTB23(intI))
-            Grid2.Height = 47 + intTB2 * 22
-        Next intI
+            Grid2.RowCount = 1
+            For intI = 0 To intTB2 - 1
+                Grid2.Rows.Add(intI + 1, sngTB22(intI), sngTB23(intI))
+                Grid2.Height = 47 + intTB2 * 22
+            Next intI
 
-        Grid3.RowCount = 1
-        For intI = 0 To intTB4 - 1
-            Grid3.Rows.Add(intI + 1, sngTB44(intI), sngTB45(intI))
-            Grid3.Height = 47 + intTB4 * 22
-        Next intI
+            Grid3.RowCount = 1
+            For intI = 0 To intTB4 - 1
+                Grid3.Rows.Add(intI + 1, sngTB44(intI), sngTB45(intI))
+                Grid3.Height = 47 + intTB4 * 22
+            Next intI
 
-        APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
-        APP.Quit()
-        ' Excel has quit, so Get Data is not offered again.
+            APP.ActiveWorkbook.Close(False, Form1.OFD1.FileName)
+        Finally
+            APP.Quit()
+        End Try
+        ' Get Data is not offered again.
         btnCopy.Enabled = False
         btnCompute.Enabled = True
     End Sub
@@ -120,7 +125,8 @@ Public Class Form9
 
         'S6 Look out man duties
         For intI = 0 To intTB2 - 1
-            sngMan15 = sngMan15 + sngTB22(intI) / sngTB23(intI)
+            ' A gang with no length (a blank cell) adds nothing.
+            If sngTB23(intI) <> 0 Then sngMan15 = sngMan15 + sngTB22(intI) / sngTB23(intI)
         Next intI
         ' Example: 2 km poor visibility in a 10 km gang plus 3 in 6 gives 0.2 + 0.5 = 0.7, times
         ' 294 = 205.8 mandays.
@@ -173,8 +179,8 @@ Public Class Form9
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings
             If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+                PrintDocument1.Print()
             End If
-            PrintDocument1.Print()
         End If
         btnPrint.Enabled = False
         btnNext.Enabled = True
@@ -189,6 +195,8 @@ Public Class Form9
         Me.Memoryimage = New Bitmap(formSize.Width, formSize.Height, myGraphics1)
         myGraphics2 = Drawing.Graphics.FromImage(Me.Memoryimage)
         myGraphics2.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, formSize)
+        myGraphics2.Dispose()
+        myGraphics1.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

@@ -17,6 +17,10 @@ Public Class Form1Tests
     Public Sub BrowsePutsTheChosenFileInTxtT11AndEnablesProceed()
         Using app As New RunningProgram
             Dim f1 = app.Shown(Of MCNTM_Calculations.Form1)()
+            app.Click(f1.btnFile, "Cancel")
+            Assert.Equal("", app.Read(Function() f1.txtT11.Text))
+            Assert.False(app.Read(Function() f1.btnProceed.Enabled))
+
             app.Click(f1.btnFile, "Open|" & RunningProgram.Sample)
             Assert.Equal(RunningProgram.Sample, app.Read(Function() f1.txtT11.Text))
             Assert.True(app.Read(Function() f1.btnProceed.Enabled))

@@ -22,6 +22,22 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub AnotherGaugeGetsTheDataAgainAndComputeStartsAfresh()
+        Using app As New RunningProgram
+            Dim f2 = app.Proceed()
+            app.Act(Sub() f2.optMG.PerformClick())
+            app.Click(f2.btnCopy)
+            app.Click(f2.btnCompute)
+            ' Complete chooses BG, which offers Get Data again.
+            app.Complete(f2)
+            app.Click(app.Shown(Of MCNTM_Calculations.Form3)().btnNext)
+            Dim f6 = app.Shown(Of MCNTM_Calculations.Form6)()
+            ' The LWR total counts each segment once: 5 + 8 + 0 km.
+            Assert.Equal({"BG", "13"}, app.Read(Function() {f6.txtT13.Text, f6.txtM21.Text}))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ComputeRefusesKmToBelowKmFrom()
         Using app As New RunningProgram
             Dim f2 = app.Proceed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "km-to-below-km-from.xls"))

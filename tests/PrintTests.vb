@@ -42,4 +42,20 @@ Public Class PrintTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintCancelledInTheDialogPrintsNothingOnAnyScreen()
+        Using app As New RunningProgram
+            Dim before = Pdfs()
+            app.Complete(app.Proceed(), "Yes", "Cancel")
+            app.Click(app.Shown(Of MCNTM_Calculations.Form3)().btnNext)
+            app.Complete(app.Shown(Of MCNTM_Calculations.Form6)(), "Yes", "Cancel")
+            app.Complete(app.Shown(Of MCNTM_Calculations.Form7)(), "Yes", "Cancel")
+            app.Complete(app.Shown(Of MCNTM_Calculations.Form8)(), "Yes", "Cancel")
+            app.Complete(app.Shown(Of MCNTM_Calculations.Form9)(), "Yes", "Cancel")
+            app.Shown(Of MCNTM_Calculations.Form10)()
+            Thread.Sleep(3000)
+            Assert.Empty(Pdfs().Except(before))
+        End Using
+    End Sub
+
 End Class

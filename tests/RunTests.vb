@@ -23,4 +23,19 @@ Public Class RunTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub GetDataOnForm2AndForm6TakesLongLists()
+        Using app As New RunningProgram
+            Dim f2 = app.Proceed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "long-lists.xls"))
+            app.Complete(f2)
+            Assert.Equal(22, app.Rows(f2.Grid1))
+            app.Click(app.Shown(Of MCNTM_Calculations.Form3)().btnNext)
+            Dim f6 = app.Shown(Of MCNTM_Calculations.Form6)()
+            app.Complete(f6)
+            ' 14 beat lengths and 14 locations, each of 1 day, 1 beat, 1 shift and 1 man.
+            Assert.Equal({14, 14}, {app.Rows(f6.Grid1), app.Rows(f6.Grid2)})
+            Assert.Equal({"14", "14"}, app.Read(Function() {f6.txtM12.Text, f6.txtM42.Text}))
+        End Using
+    End Sub
+
 End Class

@@ -99,11 +99,11 @@ Public NotInheritable Class RunningProgram
         Return Shown(Of MCNTM_Calculations.Form2)()
     End Function
 
-    ''' <summary>Get Data, Compute, Print answered No, then Next, as each data screen has them.</summary>
-    Public Sub Complete(screen As Form)
+    ''' <summary>Get Data, Compute, Print answered No (or as given), then Next, as each data screen has them.</summary>
+    Public Sub Complete(screen As Form, ParamArray printAnswers As String())
         If TypeOf screen Is MCNTM_Calculations.Form2 Then Act(Sub() DirectCast(screen, MCNTM_Calculations.Form2).optBG.Checked = True)
         For Each name In {"btnCopy", "btnCompute", "btnPrint", "btnNext"}
-            Click(CType(screen.Controls(name), Button), If(name = "btnPrint", {"No"}, {}))
+            Click(CType(screen.Controls(name), Button), If(name <> "btnPrint", {}, If(printAnswers.Length > 0, printAnswers, {"No"})))
         Next
     End Sub
 
