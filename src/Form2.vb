@@ -189,9 +189,9 @@ Public Class Form2
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        Dim intJ As Integer = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
+        Dim MsgAns As Integer = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
 
-        If intJ = vbYes Then
+        If MsgAns = vbYes Then
             CaptureScreen()
             ' Only OK prints, on the printer settings chosen in the dialog.
             PDG1.PrinterSettings = PrintDocument1.PrinterSettings

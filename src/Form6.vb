@@ -157,8 +157,7 @@ Public Class Form6
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim result As Integer = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
-        ' 6 is the Yes result.
-        If result = 6 Then
+        If result = MsgBoxResult.Yes Then
             ' The capture is taken before the print dialog opens, so the dialog does not appear in
             ' the image.
             CaptureScreen()

@@ -126,9 +126,9 @@ Public Class Form7
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim t As New Integer
-        t = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
-        If t = 6 Then ' MsgBoxResult.Yes (=6) is returned when 'Yes' is clicked
+        Dim MsgAns As Integer
+        MsgAns = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
+        If MsgAns = MsgBoxResult.Yes Then
             ' The capture must happen before the print dialog opens, so the dialog is not in the
             ' image. It copies screen pixels, so any window covering the form is printed too.
             CaptureScreen()

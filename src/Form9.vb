@@ -170,9 +170,9 @@ Public Class Form9
 
     Dim Memoryimage As Bitmap
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim intI As Integer
-        intI = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
-        If intI = vbYes Then
+        Dim MsgAns As Integer
+        MsgAns = MsgBox("Click 'Yes' to take a print", MsgBoxStyle.YesNo, "Do you want a Print of the Page?")
+        If MsgAns = vbYes Then
             ' The screen is captured before the print dialog opens, since CopyFromScreen copies
             ' whatever is on screen over the form's area.
             CaptureScreen()
