@@ -68,7 +68,7 @@ Public Class Form2
         APP = New Excel.ApplicationClass
         Try
             workbook = APP.Workbooks.Open(Form1.OFD1.FileName)
-            worksheet = DirectCast(workbook.Sheets(1), Excel.Worksheet)
+            worksheet = workbook.Sheets(1)
 
             ' Cell B1 holds the segment count, and segment rows start at sheet row 3. The arrays are
             ' sized to that count.

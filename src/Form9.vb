@@ -188,15 +188,15 @@ Public Class Form9
 
     Private Sub CaptureScreen()
         Dim formSize As Size = Me.Size
-        Dim myGraphics1 As Graphics
-        Dim myGraphics2 As Graphics
+        Dim myGraphics As Graphics
+        Dim memoryGraphics As Graphics
 
-        myGraphics1 = Me.CreateGraphics()
-        Me.Memoryimage = New Bitmap(formSize.Width, formSize.Height, myGraphics1)
-        myGraphics2 = Drawing.Graphics.FromImage(Me.Memoryimage)
-        myGraphics2.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, formSize)
-        myGraphics2.Dispose()
-        myGraphics1.Dispose()
+        myGraphics = Me.CreateGraphics()
+        Me.Memoryimage = New Bitmap(formSize.Width, formSize.Height, myGraphics)
+        memoryGraphics = Graphics.FromImage(Me.Memoryimage)
+        memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, formSize)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

@@ -21,7 +21,7 @@ Public Class PrintTests
             Dim f2 = ComputedForm2(app)
             Dim before = Pdfs()
             app.Click(f2.btnPrint, "Yes", "OK")
-            Dim printed = RunningProgram.WaitFor(Function() Pdfs().Except(before).ToArray().Length > 0, "a new PDF")
+            RunningProgram.WaitFor(Function() Pdfs().Except(before).ToArray().Length > 0, "a new PDF")
             Thread.Sleep(2000)
             Dim made = Pdfs().Except(before).ToArray()
             Assert.Single(made)
