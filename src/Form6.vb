@@ -17,14 +17,14 @@ Public Class Form6
     ''' Get Data sizes the arrays to the sheet's counts of beat lengths and vulnerable locations.
     ''' </summary>
     Dim intTB(12) As Integer                    'tb-No days needing patrolling in button & no of equal BLs below this BL(B.L No.)
-    Dim intND(12) As Integer                    'nd-No of Duty shifts
+    Dim intND(12) As Integer                    'nd-No of days needing patrolling in the BL
     Dim intNBL(12) As Integer                   'nbl-No of BL in each beat length(Length)
     Dim intNS(12) As Integer                    'ns-No of Shifts(Gang here)
-    Dim intNM(12) As Integer                    'nm-No of Mandays in BL
+    Dim intNM(12) As Integer                    'nm-No of men in each shift
     Dim intI As Integer
     Dim intVL As Integer                        'vl-No of vulnerable locations
     Dim intNVL(12) As Integer                   'nvl-No of days needing Patrolling in the Beat Length
-    Dim intDV(12) As Integer                    'dv-No of duty Shifts
+    Dim intDV(12) As Integer                    'dv-No of days watching is required
     Dim intDS(12) As Integer                    'ds-No of shifts
     Dim intN4 As Integer                        'temporary NS + 1  for   ND(10)==1
     Dim intN5 As Integer                        'temporary NS + 1  for   ND(10)<>1
@@ -34,7 +34,7 @@ Public Class Form6
     Dim sngMan2 As Single                       'M2. Hot Weather Patrolling
     Dim sngMan3 As Single                       'M3. Cold Weather Patrolling
     Dim sngMan4 As Single                       'M4. Vulnerable Location Patrolling
-    Public sngTman1 As Single                   'Patrolling for Miscellaneous Activities- Mandays are stored here for transferring to Form8 for total no of Mandays
+    Public sngTman1 As Single                   'Patrolling for Miscellaneous Activities- Mandays are stored here for transferring to Form7 for total no of Mandays
     '--------------------------------------------------------
 
     Dim Memoryimage As System.Drawing.Bitmap
@@ -144,7 +144,7 @@ Public Class Form6
         txtM42.Text = Format(sngMan4, "####")
         btnPrint.Enabled = True
         btnCompute.Enabled = False
-        ' Form8 reads this total. It stays 0 from Load until Compute runs.
+        ' Form7 reads this total. It stays 0 from Load until Compute runs.
         sngTman1 = sngMan1 + sngMan2 + sngMan3 + sngMan4                                         'Total Mandays for Patrolling for Miscellaneous Activities
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

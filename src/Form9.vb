@@ -15,9 +15,9 @@ Public Class Form9
 
     Private Sub Form9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Passing System parameters
-        txtT11.Text = Form1.txtT10.Text 'ranking'
+        txtT11.Text = Form1.txtT10.Text 'Sr. SE'
         txtT13.Text = Form2.txtT13.Text 'Gauge'
-        txtT14.Text = Form1.txtT14.Text 'S&T Division of Zonal Railway'
+        txtT14.Text = Form1.txtT14.Text 'Index'
         'Initialisations
         sngMan14 = 0
         sngMan15 = 0
